@@ -38,9 +38,8 @@ Module Module1
         N2 = ""
         On Error Resume Next
 
-        ' At most 255 draws are made. If fewer than maxlength characters are accepted by then,
-        ' nothing is shown or added to the list.
-        For NN% = 0 To 255 - 1 Step 1
+        ' Draws go on until maxlength characters are accepted; a ticked set always lets that happen.
+        Do
             ' TimeString is "HH:mm:ss", so character 7 is the last digit of the seconds.
             N2 = Val(Microsoft.VisualBasic.DateAndTime.TimeString.Chars(7))
 
@@ -86,7 +85,7 @@ Module Module1
                 labels()
                 Return 0
             End If
-        Next NN%
+        Loop
 
         Form1.Button1.Enabled = True
 
@@ -156,9 +155,9 @@ Module Module1
             chrss = 15
         End If
         If Form1.CheckBox1.Checked = True Or Form1.CheckBox2.Checked = True Or Form1.CheckBox3.Checked = True Or Form1.CheckBox4.Checked = True Then
-            ' Each set is raised to the length separately and then summed. With lowercase and
-            ' digits at length 2 this gives 26^2 + 10^2 = 776.
-            Form1.combs.Text = (az1 ^ maxlength) + (az2 ^ maxlength) + (num10 ^ maxlength) + (chrss ^ maxlength)
+            ' The ticked sets' sizes are summed and the sum is raised to the length. With lowercase
+            ' and digits at length 2 this gives 36^2 = 1296.
+            Form1.combs.Text = (Val(az1) + Val(az2) + Val(num10) + Val(chrss)) ^ maxlength
         End If
 
     End Function
