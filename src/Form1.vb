@@ -45,7 +45,7 @@ Public Class Form1
         ExportT.Enabled = False
     End Sub
 
-    Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Copy1.Click
+    Private Sub Copy1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Copy1.Click
         Clipboard.SetText(TextBox1.Text)
     End Sub
 
