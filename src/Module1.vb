@@ -11,11 +11,8 @@ Module Module1
     Public azsmall As String = 0
     Public nums As String = 0
     Public others As String = 0
-    Public times As String
-    Public RandomClass As New System.Random
     Private SecureRng As New System.Security.Cryptography.RNGCryptoServiceProvider
     Public N2 As String
-    Public N1 As String
     Public cikul As String = 0
 
     Public getitem As String
@@ -34,7 +31,6 @@ Module Module1
 
         Form1.TextBox1.Text = ""
         symbolchr = ""
-        N1 = ""
         N2 = ""
         On Error Resume Next
 
@@ -106,7 +102,6 @@ Module Module1
         Return 0
     End Function
     Function exporttxt() As Integer
-        getitem = ""
         getitem = "Генератор За Пароли  Автор: Иван Петров - ivan.petrov@mail.example"
         For iii As Int32 = 0 To Form1.ListBox1.Items.Count - 1 Step +1
 
