@@ -5,14 +5,14 @@ Module Module1
     Public oncelist As Double
 
     ''' <summary>
-    ''' These counters are never reset, so they add up over every run.
+    ''' Characters taken from each set in the latest run; Form1.Button1_Click zeroes them first.
     ''' </summary>
     Public azcaps As String = 0
     Public azsmall As String = 0
     Public nums As String = 0
     Public others As String = 0
     Private SecureRng As New System.Security.Cryptography.RNGCryptoServiceProvider
-    Public N2 As String
+    Public secondsdigit As String
     Public cikul As String = 0
 
     Public getitem As String
@@ -31,17 +31,17 @@ Module Module1
 
         Form1.TextBox1.Text = ""
         symbolchr = ""
-        N2 = ""
+        secondsdigit = ""
         On Error Resume Next
 
         ' Draws go on until maxlength characters are accepted; a ticked set always lets that happen.
         Do
             ' TimeString is "HH:mm:ss", so character 7 is the last digit of the seconds.
-            N2 = Val(Microsoft.VisualBasic.DateAndTime.TimeString.Chars(7))
+            secondsdigit = Val(Microsoft.VisualBasic.DateAndTime.TimeString.Chars(7))
 
-            ' SecureRnd is below 1 and N2 is 0 to 9, so simvol runs from 0 to 133. For example,
-            ' 0.5 and N2 = 3 give Int(65.5) = 65. Draws outside the ticked ranges are dropped.
-            simvol = Int(125 * SecureRnd() + N2)
+            ' SecureRnd is below 1 and secondsdigit is 0 to 9, so simvol runs from 0 to 133. For example,
+            ' 0.5 and secondsdigit = 3 give Int(65.5) = 65. Draws outside the ticked ranges are dropped.
+            simvol = Int(125 * SecureRnd() + secondsdigit)
             '65-90 A-Z 97-122  num 48-57
             If Form1.CheckBox3.Checked = True Then
                 If simvol >= 48 And simvol <= 57 Then
@@ -88,7 +88,7 @@ Module Module1
     End Function
     Function scroll() As Integer
         On Error Resume Next
-        Form1.ListBox1.SelectedIndex() = Form1.ListBox1.Items.Count - 1
+        Form1.ListBox1.SelectedIndex = Form1.ListBox1.Items.Count - 1
         Return 0
     End Function
     Function labels() As Integer
@@ -103,10 +103,10 @@ Module Module1
     End Function
     Function exporttxt() As Integer
         getitem = "Генератор За Пароли  Автор: Иван Петров - ivan.petrov@mail.example"
-        For iii As Int32 = 0 To Form1.ListBox1.Items.Count - 1 Step +1
+        For iii As Int32 = 0 To Form1.ListBox1.Items.Count - 1
 
 
-            getitem = getitem + (Chr(13) + Chr(10)) _
+            getitem = getitem + vbCrLf _
                   & Form1.ListBox1.Items(iii)
 
 
